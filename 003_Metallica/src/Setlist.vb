@@ -451,11 +451,12 @@ Public Class Setlist
     End Function
 
     Public Function Update() As Boolean
-        ' Exists asks the database, but Rows.Find below searches only the rows already loaded into
-        ' DsMetallica1.Setlist.
+        ' Exists asks the database; Rows.Find below searches DsMetallica1.Setlist, which the Fill
+        ' before it loads.
         If Me.Exists(Me.SetlistNumber) Then
             Try
                 Dim myRow As DataRow
+                Me.SetlistTableAdapter.Fill(Me.DsMetallica1.Setlist)
                 ' DataRowCollection.Find looks the row up by the table's primary key and returns
                 ' Nothing when that key is not in the local table.
                 myRow = Me.DsMetallica1.Setlist.Rows.Find(Me.SetlistNumber)
@@ -505,6 +506,7 @@ Public Class Setlist
         If Me.Exists(setlistnumber) Then
             Try
                 Dim myRow As DataRow
+                Me.SetlistTableAdapter.Fill(Me.DsMetallica1.Setlist)
                 myRow = Me.DsMetallica1.Setlist.Rows.Find(setlistnumber)
                 ' This only marks the row as Deleted in the local table. The DELETE reaches the
                 ' database through the Update call that follows.
@@ -541,80 +543,31 @@ Public Class Setlist
             Me.SetlistNumber = !SetlistNumber
             Me.ShowNumber = !ShowNumber
             Me.Song01 = !Song01
-            ' Columns that hold DBNull leave the matching property untouched, so a property keeps
-            ' whatever value it had before this call rather than being reset to 0.
-            If Not !Song02 Is DBNull.Value Then
-                Me.Song02 = !Song02
-            End If
-            If Not !Song03 Is DBNull.Value Then
-                Me.Song03 = !Song03
-            End If
-            If Not !Song04 Is DBNull.Value Then
-                Me.Song04 = !Song04
-            End If
-            If Not !Song05 Is DBNull.Value Then
-                Me.Song05 = !Song05
-            End If
-            If Not !Song06 Is DBNull.Value Then
-                Me.Song06 = !Song06
-            End If
-            If Not !Song07 Is DBNull.Value Then
-                Me.Song07 = !Song07
-            End If
-            If Not !Song08 Is DBNull.Value Then
-                Me.Song08 = !Song08
-            End If
-            If Not !Song09 Is DBNull.Value Then
-                Me.Song09 = !Song09
-            End If
-            If Not !Song10 Is DBNull.Value Then
-                Me.Song10 = !Song10
-            End If
-            If Not !Song11 Is DBNull.Value Then
-                Me.Song11 = !Song11
-            End If
-            If Not !Song12 Is DBNull.Value Then
-                Me.Song12 = !Song12
-            End If
-            If Not !Song13 Is DBNull.Value Then
-                Me.Song13 = !Song13
-            End If
-            If Not !Song14 Is DBNull.Value Then
-                Me.Song14 = !Song14
-            End If
-            If Not !Song15 Is DBNull.Value Then
-                Me.Song15 = !Song15
-            End If
-            If Not !Song16 Is DBNull.Value Then
-                Me.Song16 = !Song16
-            End If
-            If Not !Song17 Is DBNull.Value Then
-                Me.Song17 = !Song17
-            End If
-            If Not !Song18 Is DBNull.Value Then
-                Me.Song18 = !Song18
-            End If
-            If Not !Song19 Is DBNull.Value Then
-                Me.Song19 = !Song19
-            End If
-            If Not !Song20 Is DBNull.Value Then
-                Me.Song20 = !Song20
-            End If
-            If Not !Song21 Is DBNull.Value Then
-                Me.Song21 = !Song21
-            End If
-            If Not !Song22 Is DBNull.Value Then
-                Me.Song22 = !Song22
-            End If
-            If Not !Song23 Is DBNull.Value Then
-                Me.Song23 = !Song23
-            End If
-            If Not !Song24 Is DBNull.Value Then
-                Me.Song24 = !Song24
-            End If
-            If Not !Song25 Is DBNull.Value Then
-                Me.Song25 = !Song25
-            End If
+            ' Columns that hold DBNull read 0, which Save treats as an empty slot.
+            Me.Song02 = If(!Song02 Is DBNull.Value, 0, !Song02)
+            Me.Song03 = If(!Song03 Is DBNull.Value, 0, !Song03)
+            Me.Song04 = If(!Song04 Is DBNull.Value, 0, !Song04)
+            Me.Song05 = If(!Song05 Is DBNull.Value, 0, !Song05)
+            Me.Song06 = If(!Song06 Is DBNull.Value, 0, !Song06)
+            Me.Song07 = If(!Song07 Is DBNull.Value, 0, !Song07)
+            Me.Song08 = If(!Song08 Is DBNull.Value, 0, !Song08)
+            Me.Song09 = If(!Song09 Is DBNull.Value, 0, !Song09)
+            Me.Song10 = If(!Song10 Is DBNull.Value, 0, !Song10)
+            Me.Song11 = If(!Song11 Is DBNull.Value, 0, !Song11)
+            Me.Song12 = If(!Song12 Is DBNull.Value, 0, !Song12)
+            Me.Song13 = If(!Song13 Is DBNull.Value, 0, !Song13)
+            Me.Song14 = If(!Song14 Is DBNull.Value, 0, !Song14)
+            Me.Song15 = If(!Song15 Is DBNull.Value, 0, !Song15)
+            Me.Song16 = If(!Song16 Is DBNull.Value, 0, !Song16)
+            Me.Song17 = If(!Song17 Is DBNull.Value, 0, !Song17)
+            Me.Song18 = If(!Song18 Is DBNull.Value, 0, !Song18)
+            Me.Song19 = If(!Song19 Is DBNull.Value, 0, !Song19)
+            Me.Song20 = If(!Song20 Is DBNull.Value, 0, !Song20)
+            Me.Song21 = If(!Song21 Is DBNull.Value, 0, !Song21)
+            Me.Song22 = If(!Song22 Is DBNull.Value, 0, !Song22)
+            Me.Song23 = If(!Song23 Is DBNull.Value, 0, !Song23)
+            Me.Song24 = If(!Song24 Is DBNull.Value, 0, !Song24)
+            Me.Song25 = If(!Song25 Is DBNull.Value, 0, !Song25)
         End With
     End Function
 

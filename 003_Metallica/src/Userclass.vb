@@ -138,6 +138,7 @@ Public Class Show
     Public Function Delete(ByVal shownumber As Integer) As Boolean
         If Exists(shownumber) Then
             Try
+                Me.ShowTableAdapter.Fill(Me.DsMetallica1.Show)
                 Dim shw As DataRow = Me.DsMetallica1.Show.Rows.Find(shownumber)
 
                 shw.Delete()
@@ -163,14 +164,10 @@ Public Class Show
         Me.Month = CInt(shw.Item("Month"))
         Me.Day = CInt(shw.Item("Day"))
         Me.City = CStr(shw.Item("City"))
-        If Not shw.Item("State") Is System.DBNull.Value Then
-            Me.State = CStr(shw.Item("State"))
-        End If
+        Me.State = If(shw.Item("State") Is System.DBNull.Value, Nothing, CStr(shw.Item("State")))
         Me.Country = CStr(shw.Item("Country"))
         Me.Venue = CStr(shw.Item("Venue"))
-        If Not shw.Item("Notes") Is System.DBNull.Value Then
-            Me.Notes = CStr(shw.Item("Notes"))
-        End If
+        Me.Notes = If(shw.Item("Notes") Is System.DBNull.Value, Nothing, CStr(shw.Item("Notes")))
         Me.Verified = CBool(shw.Item("Verified"))
     End Function
 
