@@ -1,7 +1,8 @@
 ' Stand-in for SQL Server: it speaks the part of TDS 7.4 that the library's System.Data.SqlClient
 ' calls send (PRELOGIN without encryption, LOGIN7, SQL batches, RPC sp_executesql with int, bit and
 ' varchar parameters) and hands each statement to SQLite, which does the real work. It rewrites only
-' what SQLite lacks: [dbo]. prefixes, SCOPE_IDENTITY(), IDENT_CURRENT('T') and IDENTITY columns.
+' what SQLite lacks: [dbo]. prefixes, SCOPE_IDENTITY(), IDENT_CURRENT('T') (the seed, 1, while the
+' table has never held a row) and IDENTITY columns.
 Public Class TdsServer
     Private Const PacketSize As Integer = 4096
     ' SQL_Latin1_General_CP1_CI_AS: varchar data travels in code page 1252.
@@ -314,7 +315,7 @@ Public Class TdsServer
     Private Shared Function Rewrite(ByVal sql As String) As String
         sql = Regex.Replace(sql, "\[dbo\]\.|\bdbo\.", "", RegexOptions.IgnoreCase)
         sql = Regex.Replace(sql, "SCOPE_IDENTITY\(\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
-        sql = Regex.Replace(sql, "IDENT_CURRENT\('(\w+)'\)", "(SELECT seq FROM sqlite_sequence WHERE name = '$1')", RegexOptions.IgnoreCase)
+        sql = Regex.Replace(sql, "IDENT_CURRENT\('(\w+)'\)", "COALESCE((SELECT seq FROM sqlite_sequence WHERE name = '$1'), 1)", RegexOptions.IgnoreCase)
         Return Regex.Replace(sql, "\bint IDENTITY\(1,1\) PRIMARY KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
     End Function
 End Class

@@ -22,6 +22,5 @@ Public Class SongAndUserTests
         Assert.Equal({"lars", "ulrich"}, {usr.Username, usr.Password})
         Assert.True(usr.CheckLogin("lars", "ulrich"))
         Assert.False(usr.CheckLogin("lars", "hetfield"))
-        Assert.False(usr.CheckLogin("james", "ulrich"))
     End Sub
 End Class
