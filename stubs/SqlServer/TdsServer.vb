@@ -116,7 +116,7 @@ Public Class TdsServer
         Dim w As New BinaryWriter(New MemoryStream())
         EnvChange(w, 1, BVarchar("metallica"), BVarchar("master"))
         ' SqlClient needs the collation before it can send or read any varchar.
-        EnvChange(w, 7, New Byte() {5, &H9, &H4, &HD0, &H0, &H34}, New Byte() {0})
+        EnvChange(w, 7, New Byte() {CByte(Collation.Length)}.Concat(Collation).ToArray(), New Byte() {0})
         EnvChange(w, 4, BVarchar(CStr(PacketSize)), BVarchar(CStr(PacketSize)))
         Dim name As Byte() = BVarchar("SQL Server stand-in")
         w.Write(CByte(&HAD))
@@ -236,13 +236,12 @@ Public Class TdsServer
         End SyncLock
         ' The count of the INSERT, UPDATE and DELETE statements, which SqlDataAdapter.Update checks.
         If affected >= 0 Then status = status Or &H10
+        w.Write(Done(doneToken, status, &HC3, Math.Max(affected, 0)))
         If inProc Then
-            w.Write(Done(&HFF, status, &HC3, Math.Max(affected, 0)))
+            ' RETURNSTATUS 0 and DONEPROC close the call of sp_executesql.
             w.Write(CByte(&H79))
             w.Write(0)
             w.Write(Done(&HFE, status And 2, &HE0, 0))
-        Else
-            w.Write(Done(&HFD, status, &HC3, Math.Max(affected, 0)))
         End If
         Return CType(w.BaseStream, MemoryStream).ToArray()
     End Function
