@@ -1,8 +1,9 @@
 #!/usr/bin/env bash
 # Starts the SQL Server stand-in with the schema and the example's data, runs the example against it,
-# then stops the stand-in. Build first: dotnet build Metallica.slnx
+# then stops the stand-in. It builds the solution first.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+out=$(dotnet build Metallica.slnx -nologo -v q) || { echo "$out"; exit 1; }
 log=$(mktemp)
 mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe 003_Metallica/src/metallica.sql example/data.sql >"$log" 2>&1 &
 server=$!
