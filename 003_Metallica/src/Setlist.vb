@@ -442,10 +442,11 @@ Public Class Setlist
             Me.SetlistTableAdapter.Update(Me.DsMetallica1.Setlist)
         Catch ex As Exception
             RaiseEvent DBError(ex.Message)
+            Exit Function
         End Try
 
-        ' This runs after the insert so SetlistNumber picks up the key the database assigned to
-        ' the new row.
+        ' This runs only after a successful insert, so SetlistNumber picks up the key the database
+        ' assigned to the new row.
         Me.SetlistNumber = Me.SetlistTableAdapter.GetIdentity
 
     End Function

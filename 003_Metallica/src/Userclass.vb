@@ -118,6 +118,7 @@ Public Class Show
             Me.ShowTableAdapter.Update(Me.DsMetallica1.Show)
         Catch e As Exception
             RaiseEvent DBError(e.Message)
+            Exit Function
         End Try
         Me.ShowNumber = Me.ShowTableAdapter.GetIdentity
     End Function

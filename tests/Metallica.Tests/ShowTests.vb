@@ -24,6 +24,7 @@ Public Class ShowTests
         AddHandler shw.DBError, AddressOf errors.Add
         shw.Save()
         Assert.Single(errors)
+        Assert.Equal(0, shw.ShowNumber)
     End Sub
 
     <Fact>
