@@ -577,10 +577,7 @@ Public Class Setlist
     End Function
 
     Public Function NumberOfSetlists() As Integer
-        Dim myNum As Integer
-        ' This is the row count reported by the adapter's NumRows query.
-        myNum = Me.SetlistTableAdapter.NumRows
-        Return myNum
+        Return Me.SetlistTableAdapter.NumRows
     End Function
 
     Public Function GetAll() As DataTable
