@@ -5,7 +5,7 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 out=$(dotnet build Metallica.slnx -nologo -v q) || { echo "$out"; exit 1; }
 log=$(mktemp)
-mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe 003_Metallica/src/metallica.sql example/data.sql >"$log" 2>&1 &
+mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe Metallica/metallica.sql example/data.sql >"$log" 2>&1 &
 server=$!
 trap 'kill $server; rm -f "$log"' EXIT
 until grep -q listening "$log"; do
